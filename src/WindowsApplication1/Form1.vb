@@ -42,7 +42,7 @@ Public Class Form1
         For i As Integer = 0 To BC_in - 1
             IERROR(i) = 0
         Next
-        NativeMethods.SOURCE1(X_IN, X_UIT, N, AB, RA, RB, KEER, BC, X, MAXN, IERROR, BC_in, fln2, len2, fln1, len1)
+        NativeMethods.SOURCE1(RA, RB, N, AB, X_IN, X_UIT, KEER, BC, X, BC_in, IERROR, MAXN, fln2, len2, fln1, len1)
 
         Dim Resultaat As String = "Oplopende rij getallen: " & vbNewLine
         ' Only the first N entries are shown, so N must stay at most 10, the size of X_UIT.

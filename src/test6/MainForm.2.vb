@@ -7,7 +7,7 @@ Partial Public Class MainForm
         ' Draws 0 to RangeCombo-1, and only 7 counts as a hit, so the odds are 1 in the range (99
         ' gives 1/99). A range of 7 or less can never hit.
         Dim set4 As Integer = CInt(RangeCombo.Text)
-        Dim i As Integer = Random.Shared.Next(0, set4)
+        Dim i As Integer = Int(set4 * Rnd())
         ResultLabel.Text = i
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub test6_Load(sender As Object, e As EventArgs)
+    Private Sub test6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With BetCombo
             .Items.Add(12)
             .Items.Add(13)

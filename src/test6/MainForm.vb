@@ -1985,7 +1985,7 @@ Partial Public Class MainForm
         Me.CellB60.Name = "b60"
         Me.CellB60.Size = New System.Drawing.Size(21, 19)
         Me.CellB60.TabIndex = 194
-        Me.CellB60.Text = "602"
+        Me.CellB60.Text = "60"
         Me.CellB60.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CellB59

@@ -7,6 +7,7 @@ Partial Public Class MainForm
         ' Draws 0 to RangeCombo-1, and only 7 counts as a hit, so the odds are 1 in the range (99
         ' gives 1/99). A range of 7 or less can never hit.
         Dim set4 As Integer = CInt(RangeCombo.Text)
+        Randomize()
         Dim i As Integer = Int(set4 * Rnd())
         ResultLabel.Text = i
     End Sub

@@ -49,6 +49,11 @@ Public Class MainFormTests
             Assert.Equal("-15", form.data1.Text)
             Assert.False(form.RollTimer.Enabled Or form.RoundTimer2.Enabled)
             Assert.True(form.ResetTimer.Enabled)
+
+            ' A bet box emptied to type a new bet takes no bet, and the run goes on.
+            form.BetCombo.Text = ""
+            Tick(form.RoundTimer2)
+            Assert.Equal("-15", form.data1.Text)
         End Using
     End Sub
 

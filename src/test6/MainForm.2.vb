@@ -20,7 +20,7 @@ Partial Public Class MainForm
     Private Sub kai2_Tick(sender As Object, e As EventArgs) Handles RoundTimer2.Tick
 
 
-        Dim set4 As Integer = CInt(BetCombo.Text)
+        Dim set4 As Integer = Val(BetCombo.Text)
         ' Counters live in label text and are added to as numbers, so each label must hold a
         ' numeric string before the first tick.
         RollCount.Text += +1

@@ -22,7 +22,7 @@ Public Class MainFormTests
 
     Private Shared Sub NormalHit(form As MainForm)
         form.ResultLabel.Text = "7"
-        Tick(form.RoundTimer2)
+        Tick(form.TallyTimer)
     End Sub
 
     Private Shared Sub StMisses(form As MainForm, count As Integer)
@@ -38,21 +38,21 @@ Public Class MainFormTests
             Assert.Equal({12, 13, 14, 15, 16}, form.BetCombo.Items.Cast(Of Integer)())
             form.BetCombo.SelectedIndex = 3
             Raise(form.StartLabel, "OnClick", EventArgs.Empty)
-            Assert.True(form.RollTimer.Enabled And form.RoundTimer2.Enabled)
+            Assert.True(form.RollTimer.Enabled And form.TallyTimer.Enabled)
             Assert.False(form.StartLabel.Enabled)
 
             Tick(form.RollTimer)
             Assert.InRange(CInt(form.ResultLabel.Text), 0, 98)
             form.ResultLabel.Text = "3"
-            Tick(form.RoundTimer2)
+            Tick(form.TallyTimer)
             Assert.Equal("1", form.RollCount.Text)
             Assert.Equal("-15", form.data1.Text)
-            Assert.False(form.RollTimer.Enabled Or form.RoundTimer2.Enabled)
+            Assert.False(form.RollTimer.Enabled Or form.TallyTimer.Enabled)
             Assert.True(form.ResetTimer.Enabled)
 
             ' A bet box emptied to type a new bet takes no bet, and the run goes on.
             form.BetCombo.Text = ""
-            Tick(form.RoundTimer2)
+            Tick(form.TallyTimer)
             Assert.Equal("-15", form.data1.Text)
         End Using
     End Sub
@@ -72,7 +72,7 @@ Public Class MainFormTests
             Assert.Equal(rounds(form.Controls("r1").Text),
                          {form.atari2.Text, form.atari3.Text, form.data1.Text, form.data8.Text, form.data9.Text, form.data10.Text})
             Assert.True(form.StRollTimer.Enabled And form.StTallyTimer.Enabled)
-            Assert.Equal("1", form.BoxLabel0.Text)
+            Assert.Equal("1", form.HitLogCount.Text)
             Assert.Equal("1/1", form.data6.Text)
         End Using
     End Sub
@@ -126,12 +126,12 @@ Public Class MainFormTests
     <Fact>
     Public Sub SixtiethHitStopsEveryTimer()
         Using form = Shown()
-            Dim timers = {form.RollTimer, form.RoundTimer2, form.ResetTimer, form.StRollTimer, form.StTallyTimer,
+            Dim timers = {form.RollTimer, form.TallyTimer, form.ResetTimer, form.StRollTimer, form.StTallyTimer,
                           form.StResetTimer, form.JiRollTimer, form.JiTallyTimer, form.JiResetTimer}
             For Each timer In timers
                 timer.Enabled = True
             Next
-            form.BoxLabel0.Text = "59"
+            form.HitLogCount.Text = "59"
             NormalHit(form)
             Assert.Equal("1", form.Controls("k60").Text)
             Assert.All(timers, Sub(timer) Assert.False(timer.Enabled))

@@ -2,7 +2,7 @@ Namespace test6
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub kai1_Tick(sender As Object, e As EventArgs) Handles RollTimer.Tick
+    Private Sub RollTimer_Tick(sender As Object, e As EventArgs) Handles RollTimer.Tick
 
         ' Draws 0 to RangeCombo-1, and only 7 counts as a hit, so the odds are 1 in the range (99
         ' gives 1/99). A range of 7 or less can never hit.
@@ -17,7 +17,7 @@ Partial Public Class MainForm
     ''' result is judged once, then either starts ST mode on a hit or rearms ResetTimer for the next
     ''' spin.
     ''' </summary>
-    Private Sub kai2_Tick(sender As Object, e As EventArgs) Handles RoundTimer2.Tick
+    Private Sub TallyTimer_Tick(sender As Object, e As EventArgs) Handles TallyTimer.Tick
 
 
         Dim set4 As Integer = Val(BetCombo.Text)
@@ -30,17 +30,17 @@ Partial Public Class MainForm
         data2.Text += 1
         data4.Text += 1
         RollTimer.Enabled = False
-        RoundTimer2.Enabled = False
+        TallyTimer.Enabled = False
 
         If ResultLabel.Text = 7 Then
             ResultLabel.ForeColor = Color.Red
             data3.Text += 1
             MainHitCount.Text += 1
             ' Hit-log labels k1..k60 and r1..r60 are found by name among the form's own controls.
-            ' BoxLabel0 holds the number already logged, so the next free slot is that number plus
+            ' HitLogCount holds the number already logged, so the next free slot is that number plus
             ' one.
-            Controls("k" & (BoxLabel0.Text + 1)).Text = RollCount.Text
-            Controls("k" & (BoxLabel0.Text + 1)).ForeColor = Color.Red
+            Controls("k" & (HitLogCount.Text + 1)).Text = RollCount.Text
+            Controls("k" & (HitLogCount.Text + 1)).ForeColor = Color.Red
 
             Randomize()
 
@@ -55,7 +55,7 @@ Partial Public Class MainForm
                     atari3.Text = 100
                     data1.Text += 1000
                     MaxHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "MAX"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "MAX"
 
                 Case 0, 1, 3, 5, 6, 9, 11, 13, 15, 16, 17, 19
 
@@ -63,14 +63,14 @@ Partial Public Class MainForm
                     atari3.Text = 50
                     data1.Text += 600
                     SixHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "6R"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "6R"
 
                 Case Else
                     atari2.Text = 4
                     atari3.Text = 25
                     data1.Text += 400
                     FourHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "4R"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "4R"
 
             End Select
 
@@ -78,7 +78,7 @@ Partial Public Class MainForm
             StTallyTimer.Enabled = True
             ' Incremented only after the k and r slots are written, so the slot index above
             ' matches this hit.
-            BoxLabel0.Text += 1
+            HitLogCount.Text += 1
         Else
             ResetTimer.Enabled = True
         End If
@@ -86,15 +86,15 @@ Partial Public Class MainForm
         UpdateRates()
     End Sub
 
-    Private Sub kai3_Tick(sender As Object, e As EventArgs) Handles ResetTimer.Tick
+    Private Sub ResetTimer_Tick(sender As Object, e As EventArgs) Handles ResetTimer.Tick
         ResultLabel.ForeColor = Color.Navy
         RollTimer.Enabled = True
-        RoundTimer2.Enabled = True
+        TallyTimer.Enabled = True
         ResetTimer.Enabled = False
 
     End Sub
 
-    Private Sub test6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With BetCombo
             .Items.Add(12)
             .Items.Add(13)
@@ -109,7 +109,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub stkai1_Tick(sender As Object, e As EventArgs) Handles StRollTimer.Tick
+    Private Sub StRollTimer_Tick(sender As Object, e As EventArgs) Handles StRollTimer.Tick
         ' ST draws 0..19 and hits on 7, so the odds are 1/20 regardless of RangeCombo.
         Dim d As Integer = 20
         Randomize()
@@ -118,7 +118,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub stkai2_Tick(sender As Object, e As EventArgs) Handles StTallyTimer.Tick
+    Private Sub StTallyTimer_Tick(sender As Object, e As EventArgs) Handles StTallyTimer.Tick
         StRollTimer.Enabled = False
         StTallyTimer.Enabled = False
         StRollCount.Text += 1
@@ -130,10 +130,10 @@ Partial Public Class MainForm
         If stdeme.Text = 7 Then
             stdeme.ForeColor = Color.Red
             data3.Text += 1
-            SlotLabel2.Text += 1
+            StHitCount.Text += 1
             ' A hit in ST mode resets the ST count and restarts ST, so the 10-spin window begins
             ' again.
-            Controls("k" & (BoxLabel0.Text + 1)).Text = "ST"
+            Controls("k" & (HitLogCount.Text + 1)).Text = "ST"
 
             Randomize()
 
@@ -143,26 +143,26 @@ Partial Public Class MainForm
                     atari3.Text = 100
                     data1.Text += 1000
                     MaxHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "MAX"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "MAX"
 
                 Case 0, 1, 3, 5, 6, 9, 11, 13, 15, 16, 17, 19
                     atari2.Text = 6
                     atari3.Text = 50
                     data1.Text += 600
                     SixHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "6R"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "6R"
 
                 Case Else
                     atari2.Text = 4
                     atari3.Text = 25
                     data1.Text += 400
                     FourHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "4R"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "4R"
 
             End Select
             StRollCount.Text = 0
             StResetTimer.Enabled = True
-            BoxLabel0.Text += 1
+            HitLogCount.Text += 1
         ElseIf StRollCount.Text = 10 Then
             StRollCount.Text = 0
             stdeme.Text = ""
@@ -175,14 +175,14 @@ Partial Public Class MainForm
         UpdateRates()
     End Sub
 
-    Private Sub stkai3_Tick(sender As Object, e As EventArgs) Handles StResetTimer.Tick
+    Private Sub StResetTimer_Tick(sender As Object, e As EventArgs) Handles StResetTimer.Tick
         stdeme.ForeColor = Color.Navy
         StRollTimer.Enabled = True
         StTallyTimer.Enabled = True
         StResetTimer.Enabled = False
     End Sub
 
-    Private Sub jikai1_Tick(sender As Object, e As EventArgs) Handles JiRollTimer.Tick
+    Private Sub JiRollTimer_Tick(sender As Object, e As EventArgs) Handles JiRollTimer.Tick
 
         Dim set4 As Integer = CInt(RangeCombo.Text)
         Randomize()
@@ -190,7 +190,7 @@ Partial Public Class MainForm
         jideme.Text = i
     End Sub
 
-    Private Sub jikai2_Tick(sender As Object, e As EventArgs) Handles JiTallyTimer.Tick
+    Private Sub JiTallyTimer_Tick(sender As Object, e As EventArgs) Handles JiTallyTimer.Tick
 
 
         JiRollTimer.Enabled = False
@@ -206,7 +206,7 @@ Partial Public Class MainForm
             jideme.ForeColor = Color.Red
             data3.Text += 1
             JiHitCount.Text += 1
-            Controls("k" & (BoxLabel0.Text + 1)).Text = "時短"
+            Controls("k" & (HitLogCount.Text + 1)).Text = "時短"
 
             Randomize()
 
@@ -216,7 +216,7 @@ Partial Public Class MainForm
                     atari3.Text = 100
                     data1.Text += 1000
                     MaxHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "MAX"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "MAX"
 
                 Case 0, 1, 3, 5, 6, 9, 11, 13, 15, 16, 17, 19
 
@@ -224,19 +224,19 @@ Partial Public Class MainForm
                     atari3.Text = 50
                     data1.Text += 600
                     SixHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "6R"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "6R"
 
                 Case Else
                     atari2.Text = 4
                     atari3.Text = 25
                     data1.Text += 400
                     FourHitCount.Text += 1
-                    Controls("r" & (BoxLabel0.Text + 1)).Text = "4R"
+                    Controls("r" & (HitLogCount.Text + 1)).Text = "4R"
 
             End Select
             ' A time-saving hit goes back to ST mode and not to time-saving mode.
             StResetTimer.Enabled = True
-            BoxLabel0.Text += 1
+            HitLogCount.Text += 1
 
         ElseIf JiRollCount.Text = Val(atari3.Text) - 10 Then
 
@@ -255,7 +255,7 @@ Partial Public Class MainForm
         UpdateRates()
     End Sub
 
-    Private Sub jikai3_Tick(sender As Object, e As EventArgs) Handles JiResetTimer.Tick
+    Private Sub JiResetTimer_Tick(sender As Object, e As EventArgs) Handles JiResetTimer.Tick
         jideme.ForeColor = Color.Navy
         JiRollTimer.Enabled = True
         JiTallyTimer.Enabled = True
@@ -267,7 +267,7 @@ Partial Public Class MainForm
         ' Example: 300 counted spins over 3 hits shows "1/100". Before any hit the divisor is 0,
         ' and Double division gives Infinity or NaN with no exception.
         data6.Text = "1/" & Math.Round(Val(data4.Text) / Val(Val(MainHitCount.Text) + Val(JiHitCount.Text)))
-        data7.Text = "1/" & Math.Round(Val(data5.Text) / Val(SlotLabel2.Text))
+        data7.Text = "1/" & Math.Round(Val(data5.Text) / Val(StHitCount.Text))
         data8.Text = Math.Round(Val(MaxHitCount.Text) / Val(data3.Text) * 100, 2, MidpointRounding.AwayFromZero) & "%"
         data9.Text = Math.Round(Val(SixHitCount.Text) / Val(data3.Text) * 100, 2, MidpointRounding.AwayFromZero) & "%"
         data10.Text = Math.Round(Val(FourHitCount.Text) / Val(data3.Text) * 100, 2, MidpointRounding.AwayFromZero) & "%"
@@ -278,10 +278,10 @@ Partial Public Class MainForm
     ''' <summary>
     ''' At 60 logged hits every mode's timers stop, so no k61 or r61 lookup is ever made.
     ''' </summary>
-    Private Sub b0_TextChanged(sender As Object, e As EventArgs) Handles BoxLabel0.TextChanged
-        If BoxLabel0.Text = 60 Then
+    Private Sub HitLogCount_TextChanged(sender As Object, e As EventArgs) Handles HitLogCount.TextChanged
+        If HitLogCount.Text = 60 Then
             RollTimer.Enabled = False
-            RoundTimer2.Enabled = False
+            TallyTimer.Enabled = False
             ResetTimer.Enabled = False
 
             StRollTimer.Enabled = False
@@ -296,14 +296,14 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub sta_Click(sender As Object, e As EventArgs) Handles StartLabel.Click
+    Private Sub StartLabel_Click(sender As Object, e As EventArgs) Handles StartLabel.Click
         RollTimer.Enabled = True
-        RoundTimer2.Enabled = True
+        TallyTimer.Enabled = True
         StartLabel.Enabled = False
 
 
     End Sub
-    Private Sub oyomi_Click(sender As Object, e As EventArgs) Handles ReadMeLabel.Click
+    Private Sub ReadMeLabel_Click(sender As Object, e As EventArgs) Handles ReadMeLabel.Click
         ' The relative file name is resolved against the working directory.
         System.Diagnostics.Process.Start("notepad.exe", "お読みくださいumi.txt")
 

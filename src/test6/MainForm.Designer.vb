@@ -8,7 +8,7 @@ Partial Public Class MainForm
 
     Friend WithEvents ResultLabel As Label
     Friend WithEvents RollTimer As Timer
-    Friend WithEvents RoundTimer2 As Timer
+    Friend WithEvents TallyTimer As Timer
     Friend WithEvents ResetTimer As Timer
     Friend WithEvents RollCount As Label
     Friend WithEvents StRollCount As Label
@@ -29,7 +29,7 @@ Partial Public Class MainForm
     Friend WithEvents data2 As Label
     Friend WithEvents data3 As Label
     Friend WithEvents MainHitCount As Label
-    Friend WithEvents SlotLabel2 As Label
+    Friend WithEvents StHitCount As Label
     Friend WithEvents JiHitCount As Label
     Friend WithEvents MaxHitCount As Label
     Friend WithEvents SixHitCount As Label
@@ -59,7 +59,7 @@ Partial Public Class MainForm
     Friend WithEvents BoxLabel7 As Label
     Friend WithEvents BoxLabel6 As Label
     Friend WithEvents BoxLabel5 As Label
-    Friend WithEvents BoxLabel0 As Label
+    Friend WithEvents HitLogCount As Label
     Friend WithEvents BoxLabel16 As Label
     Friend WithEvents BoxLabel15 As Label
     Friend WithEvents BoxLabel14 As Label

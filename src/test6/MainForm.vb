@@ -11,7 +11,7 @@ Partial Public Class MainForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.ResultLabel = New System.Windows.Forms.Label()
         Me.RollTimer = New System.Windows.Forms.Timer(Me.components)
-        Me.RoundTimer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.TallyTimer = New System.Windows.Forms.Timer(Me.components)
         Me.ResetTimer = New System.Windows.Forms.Timer(Me.components)
         Me.RollCount = New System.Windows.Forms.Label()
         Me.StRollCount = New System.Windows.Forms.Label()
@@ -32,7 +32,7 @@ Partial Public Class MainForm
         Me.data2 = New System.Windows.Forms.Label()
         Me.data3 = New System.Windows.Forms.Label()
         Me.MainHitCount = New System.Windows.Forms.Label()
-        Me.SlotLabel2 = New System.Windows.Forms.Label()
+        Me.StHitCount = New System.Windows.Forms.Label()
         Me.JiHitCount = New System.Windows.Forms.Label()
         Me.MaxHitCount = New System.Windows.Forms.Label()
         Me.SixHitCount = New System.Windows.Forms.Label()
@@ -62,7 +62,7 @@ Partial Public Class MainForm
         Me.BoxLabel7 = New System.Windows.Forms.Label()
         Me.BoxLabel6 = New System.Windows.Forms.Label()
         Me.BoxLabel5 = New System.Windows.Forms.Label()
-        Me.BoxLabel0 = New System.Windows.Forms.Label()
+        Me.HitLogCount = New System.Windows.Forms.Label()
         Me.BoxLabel16 = New System.Windows.Forms.Label()
         Me.BoxLabel15 = New System.Windows.Forms.Label()
         Me.BoxLabel14 = New System.Windows.Forms.Label()
@@ -290,9 +290,9 @@ Partial Public Class MainForm
         '
         Me.RollTimer.Interval = 30
         '
-        'RoundTimer2
+        'TallyTimer
         '
-        Me.RoundTimer2.Interval = 500
+        Me.TallyTimer.Interval = 500
         '
         'ResetTimer
         '
@@ -464,16 +464,16 @@ Partial Public Class MainForm
         Me.MainHitCount.Text = "0"
         Me.MainHitCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'SlotLabel2
+        'StHitCount
         '
-        Me.SlotLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.SlotLabel2.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.SlotLabel2.Location = New System.Drawing.Point(122, 256)
-        Me.SlotLabel2.Name = "uti2"
-        Me.SlotLabel2.Size = New System.Drawing.Size(72, 22)
-        Me.SlotLabel2.TabIndex = 20
-        Me.SlotLabel2.Text = "0"
-        Me.SlotLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StHitCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.StHitCount.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.StHitCount.Location = New System.Drawing.Point(122, 256)
+        Me.StHitCount.Name = "uti2"
+        Me.StHitCount.Size = New System.Drawing.Size(72, 22)
+        Me.StHitCount.TabIndex = 20
+        Me.StHitCount.Text = "0"
+        Me.StHitCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'JiHitCount
         '
@@ -761,15 +761,15 @@ Partial Public Class MainForm
         Me.BoxLabel5.Text = "5"
         Me.BoxLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'BoxLabel0
+        'HitLogCount
         '
-        Me.BoxLabel0.Location = New System.Drawing.Point(600, 81)
-        Me.BoxLabel0.Name = "b0"
-        Me.BoxLabel0.Size = New System.Drawing.Size(21, 19)
-        Me.BoxLabel0.TabIndex = 50
-        Me.BoxLabel0.Text = "0"
-        Me.BoxLabel0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BoxLabel0.Visible = False
+        Me.HitLogCount.Location = New System.Drawing.Point(600, 81)
+        Me.HitLogCount.Name = "b0"
+        Me.HitLogCount.Size = New System.Drawing.Size(21, 19)
+        Me.HitLogCount.TabIndex = 50
+        Me.HitLogCount.Text = "0"
+        Me.HitLogCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.HitLogCount.Visible = False
         '
         'BoxLabel16
         '
@@ -3102,7 +3102,7 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.BoxLabel11)
         Me.Controls.Add(Me.BoxLabel10)
         Me.Controls.Add(Me.BoxLabel9)
-        Me.Controls.Add(Me.BoxLabel0)
+        Me.Controls.Add(Me.HitLogCount)
         Me.Controls.Add(Me.BoxLabel8)
         Me.Controls.Add(Me.BoxLabel7)
         Me.Controls.Add(Me.BoxLabel6)
@@ -3132,7 +3132,7 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.SixHitCount)
         Me.Controls.Add(Me.MaxHitCount)
         Me.Controls.Add(Me.JiHitCount)
-        Me.Controls.Add(Me.SlotLabel2)
+        Me.Controls.Add(Me.StHitCount)
         Me.Controls.Add(Me.MainHitCount)
         Me.Controls.Add(Me.data3)
         Me.Controls.Add(Me.data2)

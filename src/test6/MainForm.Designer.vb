@@ -34,15 +34,15 @@ Partial Public Class MainForm
     Friend WithEvents MaxHitCount As Label
     Friend WithEvents SixHitCount As Label
     Friend WithEvents FourHitCount As Label
-    Friend WithEvents NumberLabel1 As Label
-    Friend WithEvents NumberLabel2 As Label
-    Friend WithEvents NumberLabel3 As Label
-    Friend WithEvents NumberLabel4 As Label
-    Friend WithEvents NumberLabel5 As Label
-    Friend WithEvents NumberLabel6 As Label
-    Friend WithEvents NumberLabel7 As Label
-    Friend WithEvents NumberLabel8 As Label
-    Friend WithEvents NumberLabel9 As Label
+    Friend WithEvents Item1 As Label
+    Friend WithEvents Item2 As Label
+    Friend WithEvents Item3 As Label
+    Friend WithEvents Item4 As Label
+    Friend WithEvents Item5 As Label
+    Friend WithEvents Item6 As Label
+    Friend WithEvents Item7 As Label
+    Friend WithEvents Item8 As Label
+    Friend WithEvents Item9 As Label
     Friend WithEvents KeyLabel1 As Label
     Friend WithEvents BoxLabel1 As Label
     Friend WithEvents BoxLabel2 As Label
@@ -224,9 +224,9 @@ Partial Public Class MainForm
     Friend WithEvents CellB42 As Label
     Friend WithEvents CellB41 As Label
     Friend WithEvents CellK41 As Label
-    Friend WithEvents SideCornerStk As Label
-    Friend WithEvents SideCorner As Label
-    Friend WithEvents SideCornerJi As Label
+    Friend WithEvents StOddsLabel As Label
+    Friend WithEvents OddsLabel As Label
+    Friend WithEvents JiOddsLabel As Label
     Friend WithEvents waku1 As Label
     Friend WithEvents Item14 As Label
     Friend WithEvents Item15 As Label
@@ -259,13 +259,13 @@ Partial Public Class MainForm
     Friend WithEvents data10 As Label
     Friend WithEvents Item26 As Label
     Friend WithEvents Item27 As Label
-    Friend WithEvents RollFrame1 As Label
-    Friend WithEvents RollFrame2 As Label
-    Friend WithEvents RollFrame3 As Label
-    Friend WithEvents RollFrame4 As Label
-    Friend WithEvents RollFrame5 As Label
+    Friend WithEvents Item28 As Label
+    Friend WithEvents Item29 As Label
+    Friend WithEvents Item30 As Label
+    Friend WithEvents Item31 As Label
+    Friend WithEvents Item32 As Label
     Friend WithEvents waku3 As Label
-    Friend WithEvents RollFrame6 As Label
+    Friend WithEvents Item33 As Label
     Friend WithEvents StartLabel As Label
     Friend WithEvents ReadMeLabel As Label
     Friend WithEvents TextBox1 As TextBox

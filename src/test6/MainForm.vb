@@ -37,15 +37,15 @@ Partial Public Class MainForm
         Me.MaxHitCount = New System.Windows.Forms.Label()
         Me.SixHitCount = New System.Windows.Forms.Label()
         Me.FourHitCount = New System.Windows.Forms.Label()
-        Me.NumberLabel1 = New System.Windows.Forms.Label()
-        Me.NumberLabel2 = New System.Windows.Forms.Label()
-        Me.NumberLabel3 = New System.Windows.Forms.Label()
-        Me.NumberLabel4 = New System.Windows.Forms.Label()
-        Me.NumberLabel5 = New System.Windows.Forms.Label()
-        Me.NumberLabel6 = New System.Windows.Forms.Label()
-        Me.NumberLabel7 = New System.Windows.Forms.Label()
-        Me.NumberLabel8 = New System.Windows.Forms.Label()
-        Me.NumberLabel9 = New System.Windows.Forms.Label()
+        Me.Item1 = New System.Windows.Forms.Label()
+        Me.Item2 = New System.Windows.Forms.Label()
+        Me.Item3 = New System.Windows.Forms.Label()
+        Me.Item4 = New System.Windows.Forms.Label()
+        Me.Item5 = New System.Windows.Forms.Label()
+        Me.Item6 = New System.Windows.Forms.Label()
+        Me.Item7 = New System.Windows.Forms.Label()
+        Me.Item8 = New System.Windows.Forms.Label()
+        Me.Item9 = New System.Windows.Forms.Label()
         Me.KeyLabel1 = New System.Windows.Forms.Label()
         Me.BoxLabel1 = New System.Windows.Forms.Label()
         Me.BoxLabel2 = New System.Windows.Forms.Label()
@@ -227,9 +227,9 @@ Partial Public Class MainForm
         Me.CellB42 = New System.Windows.Forms.Label()
         Me.CellB41 = New System.Windows.Forms.Label()
         Me.CellK41 = New System.Windows.Forms.Label()
-        Me.SideCornerStk = New System.Windows.Forms.Label()
-        Me.SideCorner = New System.Windows.Forms.Label()
-        Me.SideCornerJi = New System.Windows.Forms.Label()
+        Me.StOddsLabel = New System.Windows.Forms.Label()
+        Me.OddsLabel = New System.Windows.Forms.Label()
+        Me.JiOddsLabel = New System.Windows.Forms.Label()
         Me.waku1 = New System.Windows.Forms.Label()
         Me.Item14 = New System.Windows.Forms.Label()
         Me.Item15 = New System.Windows.Forms.Label()
@@ -262,13 +262,13 @@ Partial Public Class MainForm
         Me.data10 = New System.Windows.Forms.Label()
         Me.Item26 = New System.Windows.Forms.Label()
         Me.Item27 = New System.Windows.Forms.Label()
-        Me.RollFrame1 = New System.Windows.Forms.Label()
-        Me.RollFrame2 = New System.Windows.Forms.Label()
-        Me.RollFrame3 = New System.Windows.Forms.Label()
-        Me.RollFrame4 = New System.Windows.Forms.Label()
-        Me.RollFrame5 = New System.Windows.Forms.Label()
+        Me.Item28 = New System.Windows.Forms.Label()
+        Me.Item29 = New System.Windows.Forms.Label()
+        Me.Item30 = New System.Windows.Forms.Label()
+        Me.Item31 = New System.Windows.Forms.Label()
+        Me.Item32 = New System.Windows.Forms.Label()
         Me.waku3 = New System.Windows.Forms.Label()
-        Me.RollFrame6 = New System.Windows.Forms.Label()
+        Me.Item33 = New System.Windows.Forms.Label()
         Me.StartLabel = New System.Windows.Forms.Label()
         Me.ReadMeLabel = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
@@ -519,95 +519,95 @@ Partial Public Class MainForm
         Me.FourHitCount.Text = "0"
         Me.FourHitCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel1
+        'Item1
         '
-        Me.NumberLabel1.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel1.Location = New System.Drawing.Point(44, 97)
-        Me.NumberLabel1.Name = "n1"
-        Me.NumberLabel1.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel1.TabIndex = 25
-        Me.NumberLabel1.Text = "出玉収支"
-        Me.NumberLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item1.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item1.Location = New System.Drawing.Point(44, 97)
+        Me.Item1.Name = "n1"
+        Me.Item1.Size = New System.Drawing.Size(72, 22)
+        Me.Item1.TabIndex = 25
+        Me.Item1.Text = "出玉収支"
+        Me.Item1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel2
+        'Item2
         '
-        Me.NumberLabel2.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel2.Location = New System.Drawing.Point(44, 135)
-        Me.NumberLabel2.Name = "n2"
-        Me.NumberLabel2.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel2.TabIndex = 26
-        Me.NumberLabel2.Text = "総回転数"
-        Me.NumberLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item2.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item2.Location = New System.Drawing.Point(44, 135)
+        Me.Item2.Name = "n2"
+        Me.Item2.Size = New System.Drawing.Size(72, 22)
+        Me.Item2.TabIndex = 26
+        Me.Item2.Text = "総回転数"
+        Me.Item2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel3
+        'Item3
         '
-        Me.NumberLabel3.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel3.Location = New System.Drawing.Point(44, 174)
-        Me.NumberLabel3.Name = "n3"
-        Me.NumberLabel3.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel3.TabIndex = 27
-        Me.NumberLabel3.Text = "総当り回数"
-        Me.NumberLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item3.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item3.Location = New System.Drawing.Point(44, 174)
+        Me.Item3.Name = "n3"
+        Me.Item3.Size = New System.Drawing.Size(72, 22)
+        Me.Item3.TabIndex = 27
+        Me.Item3.Text = "総当り回数"
+        Me.Item3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel4
+        'Item4
         '
-        Me.NumberLabel4.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel4.Location = New System.Drawing.Point(44, 223)
-        Me.NumberLabel4.Name = "n4"
-        Me.NumberLabel4.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel4.TabIndex = 28
-        Me.NumberLabel4.Text = "通常"
-        Me.NumberLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item4.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item4.Location = New System.Drawing.Point(44, 223)
+        Me.Item4.Name = "n4"
+        Me.Item4.Size = New System.Drawing.Size(72, 22)
+        Me.Item4.TabIndex = 28
+        Me.Item4.Text = "通常"
+        Me.Item4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel5
+        'Item5
         '
-        Me.NumberLabel5.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel5.Location = New System.Drawing.Point(44, 256)
-        Me.NumberLabel5.Name = "n5"
-        Me.NumberLabel5.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel5.TabIndex = 29
-        Me.NumberLabel5.Text = "ST"
-        Me.NumberLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item5.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item5.Location = New System.Drawing.Point(44, 256)
+        Me.Item5.Name = "n5"
+        Me.Item5.Size = New System.Drawing.Size(72, 22)
+        Me.Item5.TabIndex = 29
+        Me.Item5.Text = "ST"
+        Me.Item5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel6
+        'Item6
         '
-        Me.NumberLabel6.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel6.Location = New System.Drawing.Point(44, 291)
-        Me.NumberLabel6.Name = "n6"
-        Me.NumberLabel6.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel6.TabIndex = 30
-        Me.NumberLabel6.Text = "時短"
-        Me.NumberLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item6.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item6.Location = New System.Drawing.Point(44, 291)
+        Me.Item6.Name = "n6"
+        Me.Item6.Size = New System.Drawing.Size(72, 22)
+        Me.Item6.TabIndex = 30
+        Me.Item6.Text = "時短"
+        Me.Item6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel7
+        'Item7
         '
-        Me.NumberLabel7.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel7.Location = New System.Drawing.Point(44, 334)
-        Me.NumberLabel7.Name = "n7"
-        Me.NumberLabel7.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel7.TabIndex = 31
-        Me.NumberLabel7.Text = "MAX"
-        Me.NumberLabel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item7.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item7.Location = New System.Drawing.Point(44, 334)
+        Me.Item7.Name = "n7"
+        Me.Item7.Size = New System.Drawing.Size(72, 22)
+        Me.Item7.TabIndex = 31
+        Me.Item7.Text = "MAX"
+        Me.Item7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel8
+        'Item8
         '
-        Me.NumberLabel8.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel8.Location = New System.Drawing.Point(44, 369)
-        Me.NumberLabel8.Name = "n8"
-        Me.NumberLabel8.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel8.TabIndex = 32
-        Me.NumberLabel8.Text = "6R"
-        Me.NumberLabel8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item8.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item8.Location = New System.Drawing.Point(44, 369)
+        Me.Item8.Name = "n8"
+        Me.Item8.Size = New System.Drawing.Size(72, 22)
+        Me.Item8.TabIndex = 32
+        Me.Item8.Text = "6R"
+        Me.Item8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'NumberLabel9
+        'Item9
         '
-        Me.NumberLabel9.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.NumberLabel9.Location = New System.Drawing.Point(44, 406)
-        Me.NumberLabel9.Name = "n9"
-        Me.NumberLabel9.Size = New System.Drawing.Size(72, 22)
-        Me.NumberLabel9.TabIndex = 33
-        Me.NumberLabel9.Text = "4R"
-        Me.NumberLabel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item9.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item9.Location = New System.Drawing.Point(44, 406)
+        Me.Item9.Name = "n9"
+        Me.Item9.Size = New System.Drawing.Size(72, 22)
+        Me.Item9.TabIndex = 33
+        Me.Item9.Text = "4R"
+        Me.Item9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'KeyLabel1
         '
@@ -2359,38 +2359,38 @@ Partial Public Class MainForm
         Me.CellK41.TabIndex = 155
         Me.CellK41.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'SideCornerStk
+        'StOddsLabel
         '
-        Me.SideCornerStk.BackColor = System.Drawing.Color.Violet
-        Me.SideCornerStk.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.SideCornerStk.Location = New System.Drawing.Point(490, 290)
-        Me.SideCornerStk.Name = "stkaku"
-        Me.SideCornerStk.Size = New System.Drawing.Size(48, 21)
-        Me.SideCornerStk.TabIndex = 215
-        Me.SideCornerStk.Text = "1/19.5"
-        Me.SideCornerStk.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StOddsLabel.BackColor = System.Drawing.Color.Violet
+        Me.StOddsLabel.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.StOddsLabel.Location = New System.Drawing.Point(490, 290)
+        Me.StOddsLabel.Name = "stkaku"
+        Me.StOddsLabel.Size = New System.Drawing.Size(48, 21)
+        Me.StOddsLabel.TabIndex = 215
+        Me.StOddsLabel.Text = "1/19.5"
+        Me.StOddsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'SideCorner
+        'OddsLabel
         '
-        Me.SideCorner.BackColor = System.Drawing.Color.Lime
-        Me.SideCorner.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.SideCorner.Location = New System.Drawing.Point(487, 129)
-        Me.SideCorner.Name = "kaku"
-        Me.SideCorner.Size = New System.Drawing.Size(51, 21)
-        Me.SideCorner.TabIndex = 216
-        Me.SideCorner.Text = "1/99.9"
-        Me.SideCorner.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.OddsLabel.BackColor = System.Drawing.Color.Lime
+        Me.OddsLabel.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.OddsLabel.Location = New System.Drawing.Point(487, 129)
+        Me.OddsLabel.Name = "kaku"
+        Me.OddsLabel.Size = New System.Drawing.Size(51, 21)
+        Me.OddsLabel.TabIndex = 216
+        Me.OddsLabel.Text = "1/99.9"
+        Me.OddsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'SideCornerJi
+        'JiOddsLabel
         '
-        Me.SideCornerJi.BackColor = System.Drawing.Color.Violet
-        Me.SideCornerJi.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.SideCornerJi.Location = New System.Drawing.Point(487, 337)
-        Me.SideCornerJi.Name = "jikaku"
-        Me.SideCornerJi.Size = New System.Drawing.Size(51, 21)
-        Me.SideCornerJi.TabIndex = 217
-        Me.SideCornerJi.Text = "1/99.9"
-        Me.SideCornerJi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.JiOddsLabel.BackColor = System.Drawing.Color.Violet
+        Me.JiOddsLabel.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.JiOddsLabel.Location = New System.Drawing.Point(487, 337)
+        Me.JiOddsLabel.Name = "jikaku"
+        Me.JiOddsLabel.Size = New System.Drawing.Size(51, 21)
+        Me.JiOddsLabel.TabIndex = 217
+        Me.JiOddsLabel.Text = "1/99.9"
+        Me.JiOddsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'waku1
         '
@@ -2761,65 +2761,65 @@ Partial Public Class MainForm
         Me.Item27.Text = "高確率"
         Me.Item27.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'RollFrame1
+        'Item28
         '
-        Me.RollFrame1.AutoSize = True
-        Me.RollFrame1.BackColor = System.Drawing.Color.Yellow
-        Me.RollFrame1.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.RollFrame1.Location = New System.Drawing.Point(403, 450)
-        Me.RollFrame1.Name = "n28"
-        Me.RollFrame1.Size = New System.Drawing.Size(33, 15)
-        Me.RollFrame1.TabIndex = 251
-        Me.RollFrame1.Text = "MAX"
-        Me.RollFrame1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item28.AutoSize = True
+        Me.Item28.BackColor = System.Drawing.Color.Yellow
+        Me.Item28.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item28.Location = New System.Drawing.Point(403, 450)
+        Me.Item28.Name = "n28"
+        Me.Item28.Size = New System.Drawing.Size(33, 15)
+        Me.Item28.TabIndex = 251
+        Me.Item28.Text = "MAX"
+        Me.Item28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'RollFrame2
+        'Item29
         '
-        Me.RollFrame2.AutoSize = True
-        Me.RollFrame2.BackColor = System.Drawing.Color.Yellow
-        Me.RollFrame2.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.RollFrame2.Location = New System.Drawing.Point(405, 484)
-        Me.RollFrame2.Name = "n29"
-        Me.RollFrame2.Size = New System.Drawing.Size(21, 15)
-        Me.RollFrame2.TabIndex = 252
-        Me.RollFrame2.Text = "6R"
-        Me.RollFrame2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item29.AutoSize = True
+        Me.Item29.BackColor = System.Drawing.Color.Yellow
+        Me.Item29.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item29.Location = New System.Drawing.Point(405, 484)
+        Me.Item29.Name = "n29"
+        Me.Item29.Size = New System.Drawing.Size(21, 15)
+        Me.Item29.TabIndex = 252
+        Me.Item29.Text = "6R"
+        Me.Item29.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'RollFrame3
+        'Item30
         '
-        Me.RollFrame3.AutoSize = True
-        Me.RollFrame3.BackColor = System.Drawing.Color.Yellow
-        Me.RollFrame3.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.RollFrame3.Location = New System.Drawing.Point(404, 515)
-        Me.RollFrame3.Name = "n30"
-        Me.RollFrame3.Size = New System.Drawing.Size(21, 15)
-        Me.RollFrame3.TabIndex = 253
-        Me.RollFrame3.Text = "4R"
-        Me.RollFrame3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item30.AutoSize = True
+        Me.Item30.BackColor = System.Drawing.Color.Yellow
+        Me.Item30.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item30.Location = New System.Drawing.Point(404, 515)
+        Me.Item30.Name = "n30"
+        Me.Item30.Size = New System.Drawing.Size(21, 15)
+        Me.Item30.TabIndex = 253
+        Me.Item30.Text = "4R"
+        Me.Item30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'RollFrame4
+        'Item31
         '
-        Me.RollFrame4.AutoSize = True
-        Me.RollFrame4.BackColor = System.Drawing.Color.Yellow
-        Me.RollFrame4.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.RollFrame4.Location = New System.Drawing.Point(288, 420)
-        Me.RollFrame4.Name = "n31"
-        Me.RollFrame4.Size = New System.Drawing.Size(75, 15)
-        Me.RollFrame4.TabIndex = 254
-        Me.RollFrame4.Text = "実戦当り確率"
-        Me.RollFrame4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item31.AutoSize = True
+        Me.Item31.BackColor = System.Drawing.Color.Yellow
+        Me.Item31.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item31.Location = New System.Drawing.Point(288, 420)
+        Me.Item31.Name = "n31"
+        Me.Item31.Size = New System.Drawing.Size(75, 15)
+        Me.Item31.TabIndex = 254
+        Me.Item31.Text = "実戦当り確率"
+        Me.Item31.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'RollFrame5
+        'Item32
         '
-        Me.RollFrame5.AutoSize = True
-        Me.RollFrame5.BackColor = System.Drawing.Color.Yellow
-        Me.RollFrame5.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.RollFrame5.Location = New System.Drawing.Point(431, 420)
-        Me.RollFrame5.Name = "n32"
-        Me.RollFrame5.Size = New System.Drawing.Size(67, 15)
-        Me.RollFrame5.TabIndex = 255
-        Me.RollFrame5.Text = "ラウンド分布"
-        Me.RollFrame5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item32.AutoSize = True
+        Me.Item32.BackColor = System.Drawing.Color.Yellow
+        Me.Item32.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item32.Location = New System.Drawing.Point(431, 420)
+        Me.Item32.Name = "n32"
+        Me.Item32.Size = New System.Drawing.Size(67, 15)
+        Me.Item32.TabIndex = 255
+        Me.Item32.Text = "ラウンド分布"
+        Me.Item32.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'waku3
         '
@@ -2832,18 +2832,18 @@ Partial Public Class MainForm
         Me.waku3.TabIndex = 256
         Me.waku3.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'RollFrame6
+        'Item33
         '
-        Me.RollFrame6.AutoSize = True
-        Me.RollFrame6.BackColor = System.Drawing.Color.Yellow
-        Me.RollFrame6.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
-        Me.RollFrame6.ForeColor = System.Drawing.Color.Red
-        Me.RollFrame6.Location = New System.Drawing.Point(354, 395)
-        Me.RollFrame6.Name = "n33"
-        Me.RollFrame6.Size = New System.Drawing.Size(88, 25)
-        Me.RollFrame6.TabIndex = 257
-        Me.RollFrame6.Text = "検証結果"
-        Me.RollFrame6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Item33.AutoSize = True
+        Me.Item33.BackColor = System.Drawing.Color.Yellow
+        Me.Item33.Font = New System.Drawing.Font("Yu Gothic UI Semibold", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Item33.ForeColor = System.Drawing.Color.Red
+        Me.Item33.Location = New System.Drawing.Point(354, 395)
+        Me.Item33.Name = "n33"
+        Me.Item33.Size = New System.Drawing.Size(88, 25)
+        Me.Item33.TabIndex = 257
+        Me.Item33.Text = "検証結果"
+        Me.Item33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'StartLabel
         '
@@ -2900,12 +2900,12 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.ReadMeLabel)
         Me.Controls.Add(Me.StartLabel)
-        Me.Controls.Add(Me.RollFrame6)
-        Me.Controls.Add(Me.RollFrame5)
-        Me.Controls.Add(Me.RollFrame4)
-        Me.Controls.Add(Me.RollFrame3)
-        Me.Controls.Add(Me.RollFrame2)
-        Me.Controls.Add(Me.RollFrame1)
+        Me.Controls.Add(Me.Item33)
+        Me.Controls.Add(Me.Item32)
+        Me.Controls.Add(Me.Item31)
+        Me.Controls.Add(Me.Item30)
+        Me.Controls.Add(Me.Item29)
+        Me.Controls.Add(Me.Item28)
         Me.Controls.Add(Me.Item27)
         Me.Controls.Add(Me.Item26)
         Me.Controls.Add(Me.data10)
@@ -2935,9 +2935,9 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.Item13)
         Me.Controls.Add(Me.Item15)
         Me.Controls.Add(Me.Item14)
-        Me.Controls.Add(Me.SideCornerJi)
-        Me.Controls.Add(Me.SideCorner)
-        Me.Controls.Add(Me.SideCornerStk)
+        Me.Controls.Add(Me.JiOddsLabel)
+        Me.Controls.Add(Me.OddsLabel)
+        Me.Controls.Add(Me.StOddsLabel)
         Me.Controls.Add(Me.ResultLabel60)
         Me.Controls.Add(Me.ResultLabel59)
         Me.Controls.Add(Me.ResultLabel58)
@@ -3119,15 +3119,15 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.BoxLabel2)
         Me.Controls.Add(Me.BoxLabel1)
         Me.Controls.Add(Me.KeyLabel1)
-        Me.Controls.Add(Me.NumberLabel9)
-        Me.Controls.Add(Me.NumberLabel8)
-        Me.Controls.Add(Me.NumberLabel7)
-        Me.Controls.Add(Me.NumberLabel6)
-        Me.Controls.Add(Me.NumberLabel5)
-        Me.Controls.Add(Me.NumberLabel4)
-        Me.Controls.Add(Me.NumberLabel3)
-        Me.Controls.Add(Me.NumberLabel2)
-        Me.Controls.Add(Me.NumberLabel1)
+        Me.Controls.Add(Me.Item9)
+        Me.Controls.Add(Me.Item8)
+        Me.Controls.Add(Me.Item7)
+        Me.Controls.Add(Me.Item6)
+        Me.Controls.Add(Me.Item5)
+        Me.Controls.Add(Me.Item4)
+        Me.Controls.Add(Me.Item3)
+        Me.Controls.Add(Me.Item2)
+        Me.Controls.Add(Me.Item1)
         Me.Controls.Add(Me.FourHitCount)
         Me.Controls.Add(Me.SixHitCount)
         Me.Controls.Add(Me.MaxHitCount)

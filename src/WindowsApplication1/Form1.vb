@@ -61,7 +61,7 @@ Public Class Form1
             Return value.Substring(0, totalLength)
         End If
 
-        Return value.PadRight(totalLength, CType(padding, Char))
+        Return value.PadRight(totalLength, padding)
     End Function
 End Class
 End Namespace

@@ -6,10 +6,8 @@ Partial Public Class MainForm
 
         ' Draws 0 to RangeCombo-1, and only 7 counts as a hit, so the odds are 1 in the range (99
         ' gives 1/99). A range of 7 or less can never hit.
-        Dim set4 As Integer = CInt(RangeCombo.Text)
         Randomize()
-        Dim i As Integer = Int(set4 * Rnd())
-        ResultLabel.Text = i
+        ResultLabel.Text = Int(CInt(RangeCombo.Text) * Rnd())
     End Sub
 
     ''' <summary>
@@ -20,13 +18,13 @@ Partial Public Class MainForm
     Private Sub TallyTimer_Tick(sender As Object, e As EventArgs) Handles TallyTimer.Tick
 
 
-        Dim set4 As Integer = Val(BetCombo.Text)
+        Dim bet As Integer = Val(BetCombo.Text)
         ' Counters live in label text and are added to as numbers, so each label must hold a
         ' numeric string before the first tick.
-        RollCount.Text += +1
+        RollCount.Text += 1
         ' The bet is taken only on normal spins. ST and time-saving spins never reduce the
         ' balance.
-        data1.Text -= set4
+        data1.Text -= bet
         data2.Text += 1
         data4.Text += 1
         RollTimer.Enabled = False
@@ -111,10 +109,8 @@ Partial Public Class MainForm
 
     Private Sub StRollTimer_Tick(sender As Object, e As EventArgs) Handles StRollTimer.Tick
         ' ST draws 0..19 and hits on 7, so the odds are 1/20 regardless of RangeCombo.
-        Dim d As Integer = 20
         Randomize()
-        Dim asu As Integer = Int(d * Rnd())
-        stdeme.Text = asu
+        stdeme.Text = Int(20 * Rnd())
 
     End Sub
 
@@ -184,10 +180,8 @@ Partial Public Class MainForm
 
     Private Sub JiRollTimer_Tick(sender As Object, e As EventArgs) Handles JiRollTimer.Tick
 
-        Dim set4 As Integer = CInt(RangeCombo.Text)
         Randomize()
-        Dim i As Integer = Int(set4 * Rnd())
-        jideme.Text = i
+        jideme.Text = Int(CInt(RangeCombo.Text) * Rnd())
     End Sub
 
     Private Sub JiTallyTimer_Tick(sender As Object, e As EventArgs) Handles JiTallyTimer.Tick
@@ -266,7 +260,7 @@ Partial Public Class MainForm
     Private Sub UpdateRates()
         ' Example: 300 counted spins over 3 hits shows "1/100". Before any hit the divisor is 0,
         ' and Double division gives Infinity or NaN with no exception.
-        data6.Text = "1/" & Math.Round(Val(data4.Text) / Val(Val(MainHitCount.Text) + Val(JiHitCount.Text)))
+        data6.Text = "1/" & Math.Round(Val(data4.Text) / (Val(MainHitCount.Text) + Val(JiHitCount.Text)))
         data7.Text = "1/" & Math.Round(Val(data5.Text) / Val(StHitCount.Text))
         data8.Text = Math.Round(Val(MaxHitCount.Text) / Val(data3.Text) * 100, 2, MidpointRounding.AwayFromZero) & "%"
         data9.Text = Math.Round(Val(SixHitCount.Text) / Val(data3.Text) * 100, 2, MidpointRounding.AwayFromZero) & "%"
@@ -323,7 +317,7 @@ Partial Public Class MainForm
         LinkLabel2.LinkVisited = True
 
         'シェルにファイルやフォルダを開くように指示する
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(objProcStartInf)
+        System.Diagnostics.Process.Start(objProcStartInf)
 
     End Sub
 
